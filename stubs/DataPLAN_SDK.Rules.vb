@@ -16,8 +16,8 @@ Namespace DataPLAN_SDK.Rules
 
         ''' <summary>An open connection to the archive file with a transaction begun on it.</summary>
         Public Class CommandConnection
-            Public ReadOnly Connection As SqliteConnection
-            Public ReadOnly Transaction As SqliteTransaction
+            Public ReadOnly Connection As System.Data.Common.DbConnection
+            Public ReadOnly Transaction As System.Data.Common.DbTransaction
 
             Public Sub New(ByVal StringConnection As String)
                 Dim builder As New System.Data.Common.DbConnectionStringBuilder
@@ -105,7 +105,7 @@ Namespace DataPLAN_SDK.Rules
         End Sub
 
         Private Function Command(ByVal CommandConnection As CommandConnection, ByVal SQL As String, ByVal Values() As Object) As SqliteCommand
-            Dim cmd As New SqliteCommand(SQL, CommandConnection.Connection, CommandConnection.Transaction)
+            Dim cmd As New SqliteCommand(SQL, CType(CommandConnection.Connection, SqliteConnection), CType(CommandConnection.Transaction, SqliteTransaction))
             For Each v As Object In Values
                 cmd.Parameters.Add(New SqliteParameter With {.Value = If(v Is Nothing, DBNull.Value, v)})
             Next

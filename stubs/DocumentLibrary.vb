@@ -68,12 +68,17 @@ Namespace DocumentLibrary.Data.Common
 
     Public Class DocumentTypeDetailsDataTable
         Inherits DataTable
+        Implements IEnumerable
         Public ReadOnly Property EntityNameColumn As DataColumn = Columns.Add("EntityName", GetType(String))
         Public ReadOnly Property SubEntityTypeColumn As DataColumn = Columns.Add("SubEntityType", GetType(Integer))
         Public ReadOnly Property SubEntityDescriptionColumn As DataColumn = Columns.Add("SubEntityDescription", GetType(String))
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
             Return New DocumentTypeDetailsRow(builder)
+        End Function
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Rows.GetEnumerator()
         End Function
     End Class
 
