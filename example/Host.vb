@@ -3,7 +3,7 @@
 ' the library's LibraryManager, lists its menu and, with a menu value, runs the form it returns.
 Imports Mono.Data.Sqlite
 
-Module Host
+Public Module Host
     Function Main(ByVal args() As String) As Integer
         If args.Length = 0 Then
             Console.WriteLine("usage: mono Host.exe <archive folder> [menu value]")

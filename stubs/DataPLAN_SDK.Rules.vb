@@ -54,6 +54,8 @@ Namespace DataPLAN_SDK.Rules
         Public Sub cmdModify(ByVal Table As DataTable, ByVal CommandConnection As CommandConnection)
             Dim rows(Table.Rows.Count - 1) As DataRow
             Table.Rows.CopyTo(rows, 0)
+            ' The new Ids written back may meet in-memory ones of rows not written yet.
+            Table.BeginLoadData()
             For Each row As DataRow In rows
                 Dim names As New List(Of String)
                 Dim values As New List(Of Object)
@@ -86,6 +88,7 @@ Namespace DataPLAN_SDK.Rules
                         Execute(CommandConnection, "DELETE FROM [" & Table.TableName & "]" & KeyWhere(row, values), values.ToArray())
                 End Select
             Next
+            Table.EndLoadData()
             Table.AcceptChanges()
         End Sub
 
