@@ -102,8 +102,11 @@ Public MustInherit Class ArchiveTest
                                        If TypeOf f Is T AndAlso f.Modal AndAlso f.Visible AndAlso seen Is Nothing Then
                                            seen = CType(f, T)
                                            timer.Stop()
-                                           Answer(seen)
-                                           If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                                           Try
+                                               Answer(seen)
+                                           Finally
+                                               If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                                           End Try
                                            Exit For
                                        End If
                                    Next

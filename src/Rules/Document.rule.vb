@@ -124,7 +124,7 @@ Namespace Rules
         ''' <summary>
         ''' Adds the document in Data (Id 0) or changes the one it names, with its lines and
         ''' features, and writes a history row. Quantity, Total and, where the kind has it, Tax
-        ''' come from the lines; an OwnerDocumentId above 0 is stored as IdInvoice. Returns the Id.
+        ''' come from the lines; OwnerDocumentId is stored as IdInvoice. Returns the Id.
         ''' </summary>
         Friend Function Save(ByVal Data As DataTable, ByVal Details As DataTable, ByVal Features As Feature_Entity_DefaultDataTable, ByVal FeatureTable As DataTable, ByVal History As DataTable, ByVal OwnerDocumentId As Long, ByVal CommandConnection As CommandConnection) As Long
             Return Run(CommandConnection, Function(cc)
@@ -138,7 +138,8 @@ Namespace Rules
                                               source("Quantity") = quantity
                                               source("Total") = total
                                               If Data.Columns.Contains("Tax") Then source("Tax") = tax
-                                              If OwnerDocumentId > 0 AndAlso Data.Columns.Contains("IdInvoice") Then source("IdInvoice") = OwnerDocumentId
+                                              ' A new document takes its owner, 0 when none; a change keeps the stored one unless given.
+                                              If Data.Columns.Contains("IdInvoice") AndAlso (OwnerDocumentId > 0 OrElse CLng(source("Id")) <= 0) Then source("IdInvoice") = OwnerDocumentId
 
                                               Dim header As DataTable = Data
                                               Dim action As EntityChangeAction = EntityChangeAction.AddNew
