@@ -29,6 +29,8 @@ Public Class NCTests
                                                                             d.btnOK.PerformClick()
                                                                         End Sub)
         Assert.Equal("Trovati: 1", frm.lblRowCount.Text)
+        Assert.Equal(b, frm.Id)
+        Assert.Equal("2", frm.Code)
 
         frm.btnDelete.PerformClick()
         Assert.Equal("Sei sicuro?", Dialog.LastText)

@@ -19,9 +19,9 @@ Public Class frmNC
     Public ReadOnly Property Code() As String
         Get
             If DGW.SelectedRows.Count > 0 Then
-                ' This reads cell 3 by position, so reordering the designer columns changes what
-                ' it returns. It returns an empty string when no row is selected.
-                Code = DGW.SelectedRows(0).Cells(3).Value
+                ' Cell 4 is the document number column, after the hidden Id and IdInvoice, the
+                ' image and the date. It returns an empty string when no row is selected.
+                Code = DGW.SelectedRows(0).Cells(4).Value
             Else
                 Code = String.Empty
             End If
