@@ -32,11 +32,11 @@ Namespace Rules
 
         ''' <summary>Chiude il DDT ripreso nella fattura IdInvoice</summary>
         Friend Sub Close(ByVal Id As Long, ByVal IdInvoice As Long, ByVal CommandConnection As CommandConnection)
-            Dim ddt As Data._DDT.DDTDataTable = GetSingle(Id, CommandConnection)
-            ddt(0).IsClosed = True
-            ddt(0).IdInvoice = IdInvoice
-            cmdModify(ddt, CommandConnection)
-            Document.AddHistory(New Data._DDT.DDT_HistoryDataTable, ddt(0), DataPLAN_SDK.Rules.Common.Entity.EntityChangeAction.Modify, CommandConnection)
+            Document.Change(New Data._DDT.DDTDataTable, New Data._DDT.DDT_HistoryDataTable, Id, DataPLAN_SDK.Rules.Common.Entity.EntityChangeAction.Modify,
+                            Sub(r)
+                                r("IsClosed") = True
+                                r("IdInvoice") = IdInvoice
+                            End Sub, CommandConnection)
         End Sub
 
         Public Function Trash(ByVal Id As Long, Optional ByVal CommandConnection As CommandConnection = Nothing, Optional ByVal Reserved As Object = Nothing) As DialogResult

@@ -201,15 +201,20 @@ Namespace Rules
             cmdModify(History, cc)
         End Sub
 
-        ''' <summary>Moves a document to the trash (Value True) or back, with its history row.</summary>
-        Friend Sub SetTrashed(ByVal Table As DataTable, ByVal History As DataTable, ByVal Id As Long, ByVal Value As Boolean, ByVal CommandConnection As CommandConnection)
+        ''' <summary>Changes one stored document by Apply and writes its history row with Action.</summary>
+        Friend Sub Change(ByVal Table As DataTable, ByVal History As DataTable, ByVal Id As Long, ByVal Action As EntityChangeAction, ByVal Apply As Action(Of DataRow), ByVal CommandConnection As CommandConnection)
             Run(CommandConnection, Function(cc)
                                        GetSingle(Table, Id, cc)
-                                       Table.Rows(0)("IsTrashed") = Value
+                                       Apply(Table.Rows(0))
                                        cmdModify(Table, cc)
-                                       AddHistory(History, Table.Rows(0), If(Value, EntityChangeAction.Trash, EntityChangeAction.UnTrash), cc)
+                                       AddHistory(History, Table.Rows(0), Action, cc)
                                        Return Nothing
                                    End Function)
+        End Sub
+
+        ''' <summary>Moves a document to the trash (Value True) or back, with its history row.</summary>
+        Friend Sub SetTrashed(ByVal Table As DataTable, ByVal History As DataTable, ByVal Id As Long, ByVal Value As Boolean, ByVal CommandConnection As CommandConnection)
+            Change(Table, History, Id, If(Value, EntityChangeAction.Trash, EntityChangeAction.UnTrash), Sub(r) r("IsTrashed") = Value, CommandConnection)
         End Sub
 
         ''' <summary>Removes a document for good, with its lines and features.</summary>

@@ -88,13 +88,7 @@ Namespace Rules
 
         ''' <summary>Registra Import come pagato della fattura</summary>
         Public Sub ContabilityTotalPayment(ByVal Id As Long, ByVal Import As Double)
-            Document.Run(Nothing, Function(cc)
-                                      Dim invoice As Data.Invoice.InvoiceDataTable = GetSingle(Id, cc)
-                                      invoice(0).TotalPayment = Import
-                                      cmdModify(invoice, cc)
-                                      Document.AddHistory(New Data.Invoice.Invoice_HistoryDataTable, invoice(0), DataPLAN_SDK.Rules.Common.Entity.EntityChangeAction.Modify, cc)
-                                      Return Nothing
-                                  End Function)
+            Document.Change(New Data.Invoice.InvoiceDataTable, New Data.Invoice.Invoice_HistoryDataTable, Id, DataPLAN_SDK.Rules.Common.Entity.EntityChangeAction.Modify, Sub(r) r("TotalPayment") = Import, Nothing)
         End Sub
 
         ''' <summary>Le fatture non cestinate non ancora pagate del tutto, in scadenza alla loro data</summary>
