@@ -22,6 +22,16 @@ Public Class DDTTests
         Assert.Equal("Trovati: 1", frm.lblRowCount.Text)
         Assert.Equal(b, frm.Id)
 
+        ' A user without write permission: the buttons are off, and so are their keys and the double click.
+        frm.btnNew.Enabled = False : frm.btnModify.Enabled = False : frm.btnDelete.Enabled = False
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        For Each key As Keys In {Keys.F2, Keys.F3, Keys.Delete}
+            Assert.Null(OnDialog(Of frmDDT_Single)(Sub() GetType(Control).GetMethod("OnKeyDown", flags).Invoke(frm, {New KeyEventArgs(key)}), Sub(f) f.Close()))
+        Next
+        Assert.Null(OnDialog(Of frmDDT_Single)(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", flags).Invoke(frm.DGW, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)}), Sub(f) f.Close()))
+        Assert.Null(Dialog.LastText)
+        frm.btnNew.Enabled = True : frm.btnModify.Enabled = True : frm.btnDelete.Enabled = True
+
         frm.btnDelete.PerformClick()
         Assert.Equal("Sei sicuro?", Dialog.LastText)
         Assert.Equal("Trovati: 0", frm.lblRowCount.Text)

@@ -25,11 +25,16 @@ Public Class InvoiceTests
                                                                                  d.btnOK.PerformClick()
                                                                              End Sub)
         Assert.Equal("Trovati: 1", frm.lblRowCount.Text)
+        ' Without write permission the Delete key trashes nothing, as the button.
+        Dim keyDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        frm.btnDelete.Enabled = False
+        keyDown.Invoke(frm, {New KeyEventArgs(Keys.Delete)})
+        Assert.Equal("Trovati: 1", frm.lblRowCount.Text)
+        frm.btnDelete.Enabled = True
         frm.btnDelete.PerformClick()
         Assert.Equal("Trovati: 0", frm.lblRowCount.Text)
         Assert.False(Rules.Invoice.GetSingle(a)(0).IsTrashed)
 
-        Dim keyDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Assert.NotNull(OnDialog(Of frmInvoice_Feature_Default)(Sub() keyDown.Invoke(frm, {New KeyEventArgs(Keys.F9)}), Sub(f) f.btnCancel.PerformClick()))
     End Sub
 

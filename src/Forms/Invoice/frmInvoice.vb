@@ -79,11 +79,11 @@ Public Class frmInvoice
             Case Keys.F5
                 Grid_Fill()
             Case Keys.F2
-                btnModify_Click(Me.btnModify, System.EventArgs.Empty)
+                If Me.btnModify.Enabled Then btnModify_Click(Me.btnModify, System.EventArgs.Empty)
             Case Keys.F3
-                btnNew_Click(Me.btnNew, System.EventArgs.Empty)
+                If Me.btnNew.Enabled Then btnNew_Click(Me.btnNew, System.EventArgs.Empty)
             Case Keys.Delete
-                btnDelete_Click(Me.btnDelete, System.EventArgs.Empty)
+                If Me.btnDelete.Enabled Then btnDelete_Click(Me.btnDelete, System.EventArgs.Empty)
             Case Keys.F9
                 btnFeatureDefault_Click(Me.btnFeatureDefault, System.EventArgs.Empty)
         End Select
@@ -170,6 +170,7 @@ Public Class frmInvoice
                         rowIndex = r.Index
                         result = .DialogResult
                     End If
+                    .Dispose()
                 End With
             Next
             If result = System.Windows.Forms.DialogResult.OK Then
@@ -222,6 +223,7 @@ Public Class frmInvoice
     Private Sub btnFeatureDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFeatureDefault.Click
         With New Forms.Invoice.frmInvoice_Feature_Default
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
@@ -241,7 +243,7 @@ Public Class frmInvoice
     Private Sub DGW_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DGW.MouseDoubleClick
         ' When DoubleClickModify is False, a double click picks the row instead of editing it.
         If DoubleClickModify Then
-            btnModify_Click(Me.btnModify, System.EventArgs.Empty)
+            If Me.btnModify.Enabled Then btnModify_Click(Me.btnModify, System.EventArgs.Empty)
         Else
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

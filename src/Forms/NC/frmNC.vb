@@ -165,6 +165,7 @@ Public Class frmNC
                         RowIndex = Row.Index
                         Result = .DialogResult
                     End If
+                    .Dispose()
 
                 End With
             Next
@@ -222,6 +223,7 @@ Public Class frmNC
     Private Sub btnFeatureDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFeatureDefault.Click
         With New frmNC_Feature_Default
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
