@@ -26,8 +26,8 @@ Namespace Rules
 
             Try
                 If IsNothing(CommandConnection) Then
-                    bStartTransaction = True
                     CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Rules.Setting.Archive.StringConnection)
+                    bStartTransaction = True
                 End If
 
                 ''#Fatture
@@ -146,8 +146,8 @@ Namespace Rules
 
             Try
                 If IsNothing(CommandConnection) Then
-                    bStartTransaction = True
                     CommandConnection = New DataPLAN_SDK.Rules.DataAccess.CommandConnection(Rules.Setting.Archive.StringConnection)
+                    bStartTransaction = True
                 End If
 
                 ''#Fatture

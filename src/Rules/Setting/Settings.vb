@@ -14,8 +14,8 @@ Namespace Rules.Setting
 
             Try
                 If IsNothing(CommandConnection) Then
-                    bStartTransaction = True
                     CommandConnection = New DataAccess.CommandConnection(Setting.Archive.StringConnection)
+                    bStartTransaction = True
                 End If
 
                 Dim SettingDT As New Data._Settings.SettingsDataTable
