@@ -61,8 +61,8 @@ Public Class LibraryManager
     Public Function GetMenuItemList() As System.Collections.Generic.List(Of DataPLAN_SDK.Common.ListViewItem) Implements DocumentLibrary.Common.IDocument.GetMenuItemList
         Dim oMenuItem As New List(Of DataPLAN_SDK.Common.ListViewItem)
         Dim oListViewGroup As New System.Windows.Forms.ListViewGroup(Setting.Common.EntityName, Setting.Common.EntityDescription)
-        ' DBVersion comes from the database setting, while Version is this assembly's own version.
-        Dim Version As Version = Setting.DB.Version
+        ' DBVersion comes from the database setting, while item.Version is this assembly's own version.
+        Dim DBVersion As Version = Setting.DB.Version
 
         Dim item As New DataPLAN_SDK.Common.ListViewItem
         item.Text = Setting.Common.EntityDescription
@@ -77,7 +77,7 @@ Public Class LibraryManager
         item.IsListViewItem = False
         item.Group = oListViewGroup
         item.Version = My.Application.Info.Version.ToString()
-        item.DBVersion = Version.ToString()
+        item.DBVersion = DBVersion.ToString()
         oMenuItem.Add(item)
 
         If CheckPermission(Setting.Common.EntityName, PermitionType.Password) = True Then
@@ -93,7 +93,7 @@ Public Class LibraryManager
             item.IsListViewItem = True
             item.Group = oListViewGroup
             item.Version = My.Application.Info.Version.ToString()
-            item.DBVersion = Version.ToString()
+            item.DBVersion = DBVersion.ToString()
             oMenuItem.Add(item)
 
             item = New DataPLAN_SDK.Common.ListViewItem
@@ -107,7 +107,7 @@ Public Class LibraryManager
             item.IsListViewItem = True
             item.Group = oListViewGroup
             item.Version = My.Application.Info.Version.ToString()
-            item.DBVersion = Version.ToString()
+            item.DBVersion = DBVersion.ToString()
             oMenuItem.Add(item)
 
             item = New DataPLAN_SDK.Common.ListViewItem
@@ -121,7 +121,7 @@ Public Class LibraryManager
             item.IsListViewItem = True
             item.Group = oListViewGroup
             item.Version = My.Application.Info.Version.ToString()
-            item.DBVersion = Version.ToString()
+            item.DBVersion = DBVersion.ToString()
             oMenuItem.Add(item)
         End If
 
@@ -156,13 +156,13 @@ Public Class LibraryManager
     ''' Any failure from Trash.GetList is swallowed, and an empty table is returned instead.
     ''' </summary>
     Public Function TrashGetList() As TrashDataTable Implements IDocument.TrashGetList
-        Dim otablei As New TrashDataTable
+        Dim otable As New TrashDataTable
         Try
-            otablei = Trash.GetList(Nothing)
+            otable = Trash.GetList(Nothing)
         Catch ex As Exception
         End Try
 
-        Return otablei
+        Return otable
     End Function
     ''' <summary>
     ''' Unknown types are ignored. NC.UnTrash takes one argument fewer than the invoice and DDT

@@ -62,11 +62,11 @@ Public Class frmDDT
         'carica i dati
         Grid_Fill()
         'permessi
-        Dim a As Boolean = DataPLAN_SDK.Rules.Security.Common.CheckPermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Write)
-        Me.btnNew.Enabled = a
-        Me.btnModify.Enabled = a
-        Me.btnDelete.Enabled = a
-        Me.btnNewContext.Enabled = a
+        Dim isAllowedWrite As Boolean = DataPLAN_SDK.Rules.Security.Common.CheckPermission(Rules.Setting.Common.EntityName, DataPLAN_SDK.Rules.Security.Common.PermitionType.Write)
+        Me.btnNew.Enabled = isAllowedWrite
+        Me.btnModify.Enabled = isAllowedWrite
+        Me.btnDelete.Enabled = isAllowedWrite
+        Me.btnNewContext.Enabled = isAllowedWrite
         ' The context items copy the toolbar buttons, so they must be set after them.
         Me.btnModifyContext.Enabled = Me.btnModify.Enabled
         Me.btnDeleteContext.Enabled = Me.btnDelete.Enabled

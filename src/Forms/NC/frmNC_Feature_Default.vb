@@ -41,7 +41,7 @@ Public Class frmNC_Feature_Default
 
 #Region "Form Event"
 
-    Private Sub frmPeople_Client_Feature_Default_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim isAllowedModify As Boolean
 
