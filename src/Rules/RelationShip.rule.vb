@@ -33,8 +33,6 @@ Namespace Rules
                 ''#Fatture
                 Dim RelationShipsDT As New DataPLAN_SDK.Data.Common.RelationShipDataTable
 
-                SQL = String.Empty
-
                 Dim InvoiceDT As New Data.Invoice.InvoiceDataTable
                 Dim InvoiceDetailsDT As New Data.Invoice.Invoice_DetailsDataTable
 
@@ -153,8 +151,6 @@ Namespace Rules
                 ''#Fatture
                 Dim RelationShipsDT As New DataPLAN_SDK.Data.Common.RelationShipDataTable
 
-                SQL = String.Empty
-
                 Dim InvoiceDT As New Data.Invoice.InvoiceDataTable
 
                 ' There is no detail join here, so each document row matching IdSupplier yields
@@ -171,7 +167,6 @@ Namespace Rules
                     " FROM " & InvoiceDT.TableName & _
                     " WHERE " & InvoiceDT.TableName & "." & InvoiceDT.IdPeopleColumn.Caption & "=" & CStr(IdSupplier)
 
-                RelationShipsDT = New DataPLAN_SDK.Data.Common.RelationShipDataTable
                 RelationShipsDT = DataPLAN_SDK.Rules.DataAccess.cmdSelect(RelationShipsDT, SQL, CommandConnection)
 
                 Utility.FillImage(RelationShipsDT, RelationShipsDT.ImageColumn.Caption, My.Resources.Resources.Document_Invoice)

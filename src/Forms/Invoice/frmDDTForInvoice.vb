@@ -37,8 +37,7 @@ Public Class frmDDTForInvoice
             filter.IsClosed = CStr(False)
             list = Rules.DDT.GetList(filter, Nothing)
             DGW.DataSource = list
-            If DGW.RowCount > 0 _
-            Then
+            If DGW.RowCount > 0 Then
                 DGW.Rows(0).Selected = True
                 ' OK starts disabled, so it is re-evaluated after preselecting the first row.
                 DGW_SelectionChanged(DGW, EventArgs.Empty)
