@@ -86,6 +86,13 @@ Namespace Rules
             Return New Object() {New Date(Year, 1, 1), New Date(Year + 1, 1, 1)}
         End Function
 
+        ''' <summary>A match on the supplier IdPeople, its value added to Values; nothing when it is empty (any).</summary>
+        Private Function PeopleWhere(ByVal IdPeople As String, ByVal Values As List(Of Object)) As String
+            If IdPeople = String.Empty Then Return String.Empty
+            Values.Add(CLng(IdPeople))
+            Return " AND IdPeople=?"
+        End Function
+
         ''' <summary>
         ''' The documents not in the trash that match every filled field of the filter. A feature
         ''' matches where the document holds that value.
@@ -93,10 +100,7 @@ Namespace Rules
         Friend Function GetList(Of T As DataTable)(ByVal Table As T, ByVal Filter As SearchFilterBase, ByVal IsClosed As String, ByVal CommandConnection As CommandConnection) As T
             Dim SQL As String = "SELECT * FROM " & Table.TableName & " WHERE IsTrashed=?"
             Dim values As New List(Of Object) From {False}
-            If Filter.IdPeople <> String.Empty Then
-                SQL &= " AND IdPeople=?"
-                values.Add(CLng(Filter.IdPeople))
-            End If
+            SQL &= PeopleWhere(Filter.IdPeople, values)
             If IsClosed <> String.Empty Then
                 SQL &= " AND IsClosed=?"
                 values.Add(CBool(IsClosed))
@@ -259,10 +263,7 @@ Namespace Rules
         Friend Function GetDocuments(ByVal Table As DataTable, ByVal Type As SubEntityType, ByVal Filter As DocumentLibrary.Rules.Common.Document.SearchFilter) As DocumentLibrary.Data.Common.DocumentDataTable
             Dim SQL As String = "SELECT Id, DocumentNumber, DocumentDate, IdPeople, PeopleName, Total FROM " & Table.TableName & " WHERE IsTrashed=?"
             Dim values As New List(Of Object) From {False}
-            If Filter.IdPeople <> String.Empty Then
-                SQL &= " AND IdPeople=?"
-                values.Add(CLng(Filter.IdPeople))
-            End If
+            SQL &= PeopleWhere(Filter.IdPeople, values)
             Return Fill(Run(Nothing, Function(cc) cmdSelect(New DocumentLibrary.Data.Common.DocumentDataTable, SQL, cc, values.ToArray())), Type)
         End Function
 
@@ -273,10 +274,7 @@ Namespace Rules
         Friend Function GetContability(Of T As ContabilityDocumentDataTable)(ByVal Result As T, ByVal Table As DataTable, ByVal Type As SubEntityType, ByVal Where As String, ByVal IdPeople As String, ByVal CommandConnection As CommandConnection) As T
             Dim SQL As String = "SELECT Id, DocumentNumber, DocumentDate, DocumentDate AS DeadlineDate, IdPeople, PeopleName, Total+Tax AS DocumentTotal" & If(Table.Columns.Contains("TotalPayment"), ", TotalPayment", "") & " FROM " & Table.TableName & " WHERE IsTrashed=?" & Where
             Dim values As New List(Of Object) From {False}
-            If IdPeople <> String.Empty Then
-                SQL &= " AND IdPeople=?"
-                values.Add(CLng(IdPeople))
-            End If
+            SQL &= PeopleWhere(IdPeople, values)
             Return Fill(Run(CommandConnection, Function(cc) cmdSelect(Result, SQL & " ORDER BY DocumentDate", cc, values.ToArray())), Type)
         End Function
 
